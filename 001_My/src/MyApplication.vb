@@ -9,7 +9,7 @@ Namespace My
         ''' argument from the working directory, saves a copy and quits.
         ''' </summary>
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Global.Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
-            Dim bmp As Integer
+            Dim bmp As IntPtr
             Dim command As String = ""
             ' Only the first argument is read. With none, command stays empty and matches no case.
             If e.CommandLine.Count > 0 Then command = e.CommandLine(0)

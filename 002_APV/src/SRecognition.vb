@@ -30,7 +30,7 @@ Public Class SRecognition
         End If
 
         recognizer.SetInputToDefaultAudioDevice()
-        Dim numberGrammar As New Grammar(New GrammarBuilder(New Choices(Voice.fg)))
+        Dim numberGrammar As New Grammar(New GrammarBuilder(New Choices(Voice.Commands)))
 
         ' Replaces the grammar from an earlier start instead of stacking another copy.
         recognizer.UnloadAllGrammars()

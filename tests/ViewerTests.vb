@@ -1,0 +1,92 @@
+Imports APV
+
+Public Class ViewerTests
+
+    ''' <summary>
+    ''' Runs the viewer as its Main does, with these arguments. Once its message loop runs, a
+    ''' timer does act; then, on each tick, it asks done, and closes the main window once done
+    ''' says so or after 20 seconds.
+    ''' </summary>
+    Private Shared Sub RunViewer(args As String(), act As Action, done As Func(Of Frmmain, Boolean))
+        Dim deadline = DateTime.Now.AddSeconds(20)
+        Using start As New Timer With {.Interval = 100, .Enabled = True}, poll As New Timer With {.Interval = 100, .Enabled = True}
+            AddHandler start.Tick, Sub()
+                                       start.Stop()
+                                       act()
+                                   End Sub
+            AddHandler poll.Tick, Sub()
+                                      If done(Global.APV.My.Forms.Frmmain) OrElse DateTime.Now > deadline Then
+                                          poll.Stop()
+                                          Global.APV.My.Forms.Frmmain.Close()
+                                      End If
+                                  End Sub
+            Call New Global.APV.My.MyApplication().Run(args)
+        End Using
+    End Sub
+
+    Private Shared Sub ClickVoiceButton()
+        Global.APV.My.Forms.Voice.BtnVoice.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub OpenedImageIsShownAndNamedInTheTitle()
+        Dim file = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".png")
+        Using picture As New Bitmap(4, 3)
+            picture.Save(file, Imaging.ImageFormat.Png)
+        End Using
+        Dim shown As Size, title As String = Nothing
+
+        RunViewer({file}, Sub()
+                          End Sub,
+                  Function(main)
+                      If main.Pic1.Image Is Nothing Then Return False
+                      shown = main.Pic1.Image.Size
+                      title = main.Text
+                      Return True
+                  End Function)
+
+        Assert.Equal(New Size(4, 3), shown)
+        Assert.Equal(Path.GetFileName(file), title)
+    End Sub
+
+    <Fact>
+    Public Sub VoiceButtonWritesTheRecognisedCommands()
+        Dim input = Path.GetTempFileName()
+        File.WriteAllLines(input, {"下一张", "随便说说", "全屏"})
+        Environment.SetEnvironmentVariable("SPEECH_INPUT", input)
+        Dim heard As String = Nothing
+
+        Try
+            RunViewer({}, AddressOf ClickVoiceButton,
+                      Function(main)
+                          heard = main.TextBox2.Text
+                          Return heard = "下一张全屏"
+                      End Function)
+        Finally
+            Environment.SetEnvironmentVariable("SPEECH_INPUT", Nothing)
+        End Try
+
+        Assert.Equal("下一张全屏", heard)
+    End Sub
+
+    <Fact>
+    Public Sub VoiceButtonWithoutMicrophoneReportsTheErrorAndKeepsRunning()
+        Clipboard.SetText("-")
+        Dim report As String = Nothing, runningAfterReport = False
+
+        RunViewer({}, AddressOf ClickVoiceButton,
+                  Function(main)
+                      If report Is Nothing Then
+                          If Clipboard.GetText() <> "-" Then report = Clipboard.GetText()
+                          Return False
+                      End If
+                      runningAfterReport = main.Visible
+                      Return True
+                  End Function)
+
+        Assert.Contains("Cannot find the requested audio input device.", report)
+        Assert.Contains("SetInputToDefaultAudioDevice", report)
+        Assert.True(runningAfterReport)
+    End Sub
+
+End Class
