@@ -1,18 +1,16 @@
-Imports APV
-
 Public Class ViewerTests
 
     ''' <summary>
     ''' Runs the viewer as its Main does, with these arguments. Once its message loop runs, a
-    ''' timer does act; then, on each tick, it asks done, and closes the main window once done
-    ''' says so or after 20 seconds.
+    ''' timer does act, if any; then, on each tick, it asks done, and closes the main window once
+    ''' done says so or after 20 seconds.
     ''' </summary>
-    Private Shared Sub RunViewer(args As String(), act As Action, done As Func(Of Frmmain, Boolean))
+    Private Shared Sub RunViewer(args As String(), done As Func(Of Global.APV.Frmmain, Boolean), Optional act As Action = Nothing)
         Dim deadline = DateTime.Now.AddSeconds(20)
         Using start As New Timer With {.Interval = 100, .Enabled = True}, poll As New Timer With {.Interval = 100, .Enabled = True}
             AddHandler start.Tick, Sub()
                                        start.Stop()
-                                       act()
+                                       act?.Invoke()
                                    End Sub
             AddHandler poll.Tick, Sub()
                                       If done(Global.APV.My.Forms.Frmmain) OrElse DateTime.Now > deadline Then
@@ -36,14 +34,12 @@ Public Class ViewerTests
         End Using
         Dim shown As Size, title As String = Nothing
 
-        RunViewer({file}, Sub()
-                          End Sub,
-                  Function(main)
-                      If main.Pic1.Image Is Nothing Then Return False
-                      shown = main.Pic1.Image.Size
-                      title = main.Text
-                      Return True
-                  End Function)
+        RunViewer({file}, Function(main)
+                              If main.Pic1.Image Is Nothing Then Return False
+                              shown = main.Pic1.Image.Size
+                              title = main.Text
+                              Return True
+                          End Function)
 
         Assert.Equal(New Size(4, 3), shown)
         Assert.Equal(Path.GetFileName(file), title)
@@ -57,11 +53,10 @@ Public Class ViewerTests
         Dim heard As String = Nothing
 
         Try
-            RunViewer({}, AddressOf ClickVoiceButton,
-                      Function(main)
-                          heard = main.TextBox2.Text
-                          Return heard = "下一张全屏"
-                      End Function)
+            RunViewer({}, Function(main)
+                              heard = main.TextBox2.Text
+                              Return heard = "下一张全屏"
+                          End Function, AddressOf ClickVoiceButton)
         Finally
             Environment.SetEnvironmentVariable("SPEECH_INPUT", Nothing)
         End Try
@@ -74,15 +69,14 @@ Public Class ViewerTests
         Clipboard.SetText("-")
         Dim report As String = Nothing, runningAfterReport = False
 
-        RunViewer({}, AddressOf ClickVoiceButton,
-                  Function(main)
-                      If report Is Nothing Then
-                          If Clipboard.GetText() <> "-" Then report = Clipboard.GetText()
-                          Return False
-                      End If
-                      runningAfterReport = main.Visible
-                      Return True
-                  End Function)
+        RunViewer({}, Function(main)
+                          If report Is Nothing Then
+                              If Clipboard.GetText() <> "-" Then report = Clipboard.GetText()
+                              Return False
+                          End If
+                          runningAfterReport = main.Visible
+                          Return True
+                      End Function, AddressOf ClickVoiceButton)
 
         Assert.Contains("Cannot find the requested audio input device.", report)
         Assert.Contains("SetInputToDefaultAudioDevice", report)
