@@ -71,7 +71,8 @@ Public Class ViewerTests
 
         RunViewer({}, Function(main)
                           If report Is Nothing Then
-                              If Clipboard.GetText() <> "-" Then report = Clipboard.GetText()
+                              Dim copied = Clipboard.GetText()
+                              If copied <> "-" Then report = copied
                               Return False
                           End If
                           runningAfterReport = main.Visible
