@@ -50,33 +50,46 @@ Public Class ViewerTests
         Dim input = Path.GetTempFileName()
         File.WriteAllLines(input, {"下一张", "随便说说", "全屏"})
         Environment.SetEnvironmentVariable("SPEECH_INPUT", input)
-        Dim heard As String = Nothing
+        Dim heard As String = Nothing, reported = False
 
         Try
             RunViewer({}, Function(main)
                               heard = main.TextBox2.Text
-                              Return heard = "下一张全屏"
-                          End Function, AddressOf ClickVoiceButton)
+                              reported = Global.APV.My.Forms.ERDLG.Visible
+                              If reported Then Global.APV.My.Forms.ERDLG.Close()
+                              Return heard = "下一张全屏" OrElse reported
+                          End Function, Sub()
+                                            ' The second click comes while the first one still listens.
+                                            ClickVoiceButton()
+                                            ClickVoiceButton()
+                                        End Sub)
         Finally
             Environment.SetEnvironmentVariable("SPEECH_INPUT", Nothing)
         End Try
 
+        Assert.False(reported)
         Assert.Equal("下一张全屏", heard)
     End Sub
 
     <Fact>
-    Public Sub VoiceButtonWithoutMicrophoneReportsTheErrorAndKeepsRunning()
+    Public Sub VoiceButtonWithoutMicrophoneShowsTheErrorReportAndKeepsRunning()
         Clipboard.SetText("-")
-        Dim report As String = Nothing, runningAfterReport = False
+        Dim report As String = Nothing, closed = False, runningAfterReport = False
 
         RunViewer({}, Function(main)
-                          If report Is Nothing Then
-                              Dim copied = Clipboard.GetText()
-                              If copied <> "-" Then report = copied
-                              Return False
+                          If closed Then
+                              runningAfterReport = main.Visible
+                              Return True
                           End If
-                          runningAfterReport = main.Visible
-                          Return True
+                          If Global.APV.My.Forms.ERDLG.Visible Then
+                              ' Closed on the second tick that finds it open, so it has stayed open.
+                              If report IsNot Nothing Then
+                                  Global.APV.My.Forms.ERDLG.Close()
+                                  closed = True
+                              End If
+                              report = Clipboard.GetText()
+                          End If
+                          Return False
                       End Function, AddressOf ClickVoiceButton)
 
         Assert.Contains("Cannot find the requested audio input device.", report)

@@ -16,7 +16,7 @@ Namespace My
             
             Select Case command
                 Case "raw"
-                    bmp = FreeImage_Load(FREE_IMAGE_FORMAT.FIF_RAW, "0.raw", FREE_IMAGE_LOAD_OPTIONS.FILO_GIF_LOAD256)
+                    bmp = FreeImage_Load(FREE_IMAGE_FORMAT.FIF_RAW, "0.raw", FREE_IMAGE_LOAD_OPTIONS.FILO_LOAD_DEFAULT)
                   
                     '// Save as TIFF.
                     FreeImage_Save(FREE_IMAGE_FORMAT.FIF_TIFF, bmp, "raw0", FREE_IMAGE_SAVE_OPTIONS.FISO_SAVE_DEFAULT)
@@ -24,7 +24,7 @@ Namespace My
                     bmp = FreeImage_Load(FREE_IMAGE_FORMAT.FIF_PSD, "0.psd", FREE_IMAGE_LOAD_OPTIONS.FILO_LOAD_DEFAULT)
                     FreeImage_Save(FREE_IMAGE_FORMAT.FIF_TIFF, bmp, "psd0", FREE_IMAGE_SAVE_OPTIONS.FISO_SAVE_DEFAULT)
                 Case "iff"
-                    bmp = FreeImage_Load(FREE_IMAGE_FORMAT.FIF_IFF, "0.iff", FREE_IMAGE_LOAD_OPTIONS.FILO_LOAD_NOPIXELS)
+                    bmp = FreeImage_Load(FREE_IMAGE_FORMAT.FIF_IFF, "0.iff", FREE_IMAGE_LOAD_OPTIONS.FILO_LOAD_DEFAULT)
                     FreeImage_Save(FREE_IMAGE_FORMAT.FIF_PNG, bmp, "iff0", FREE_IMAGE_SAVE_OPTIONS.FISO_SAVE_DEFAULT)
                 Case "jpg2000"
                     bmp = FreeImage_Load(FREE_IMAGE_FORMAT.FIF_JP2, "0.jpg2000", FREE_IMAGE_LOAD_OPTIONS.FILO_LOAD_DEFAULT)

@@ -17,8 +17,6 @@ Public Module TestFreeImage
 
     Public Enum FREE_IMAGE_LOAD_OPTIONS
         FILO_LOAD_DEFAULT = 0
-        FILO_GIF_LOAD256 = 1
-        FILO_LOAD_NOPIXELS = &H8000
     End Enum
 
     Public Enum FREE_IMAGE_SAVE_OPTIONS

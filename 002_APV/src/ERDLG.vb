@@ -17,7 +17,6 @@ Public Class ERDLG
     Private Sub ERDLG_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         My.Computer.Clipboard.SetText(Me.Tag.ToString)
-        Me.Close()
 
     End Sub
 End Class

@@ -29,6 +29,8 @@ Public Class SRecognition
             Return
         End If
 
+        ' Ends a session that is still running, as the input can't change while one runs.
+        recognizer.RecognizeAsyncCancel()
         recognizer.SetInputToDefaultAudioDevice()
         Dim numberGrammar As New Grammar(New GrammarBuilder(New Choices(Voice.Commands)))
 

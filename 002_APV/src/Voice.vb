@@ -29,7 +29,7 @@ Public Class Voice
         sr.BeginRec(Frmmain.TextBox2)
     End Sub
     Private Sub Voice_MouseDown(sender As Object, e As MouseEventArgs) Handles BtnVoice.MouseDown, Me.MouseDown
-        Me.Opacity = 90
+        Me.Opacity = 0.9
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Me.IsMouseDown = True
         End If

@@ -57,7 +57,8 @@ Namespace Recognition
     Public Class SpeechRecognitionEngine
         Private ReadOnly grammars As New List(Of Grammar)
         Private input As String
-        Private recognizing As Boolean
+        ' The running recognition, or Nothing. Phrases of an ended one are not raised.
+        Private session As Object
 
         Public Event SpeechRecognized As EventHandler(Of SpeechRecognizedEventArgs)
 
@@ -70,8 +71,12 @@ Namespace Recognition
 
         ''' <summary>
         ''' Takes SPEECH_INPUT as the microphone. Without it, throws as on a machine with no microphone.
+        ''' Like the input of a real recognizer, it can't change while recognition runs.
         ''' </summary>
         Public Sub SetInputToDefaultAudioDevice()
+            If session IsNot Nothing Then
+                Throw New InvalidOperationException("Cannot perform this operation while the recognizer is doing recognition.")
+            End If
             input = Environment.GetEnvironmentVariable("SPEECH_INPUT")
             If String.IsNullOrEmpty(input) OrElse Not File.Exists(input) Then
                 Throw New InvalidOperationException("Cannot find the requested audio input device.")
@@ -88,24 +93,29 @@ Namespace Recognition
 
         ''' <summary>
         ''' Hears the whole input. Each line that is a phrase of a loaded grammar is raised later,
-        ''' in order, on the thread that started recognition, unless recognition has stopped by then.
+        ''' in order, on the thread that started recognition, unless this recognition has ended by then.
         ''' </summary>
         Public Sub RecognizeAsync(mode As RecognizeMode)
-            recognizing = True
+            Dim current As New Object
+            session = current
             For Each phrase In File.ReadAllLines(input)
                 If grammars.Exists(Function(g) g.Builder.Choices.Phrases.Contains(phrase)) Then
-                    AsyncOperationManager.SynchronizationContext.Post(AddressOf Recognize, phrase)
+                    AsyncOperationManager.SynchronizationContext.Post(Sub() Recognize(current, phrase), Nothing)
                 End If
             Next
         End Sub
 
         Public Sub RecognizeAsyncStop()
-            recognizing = False
+            session = Nothing
         End Sub
 
-        Private Sub Recognize(phrase As Object)
-            If recognizing Then
-                RaiseEvent SpeechRecognized(Me, New SpeechRecognizedEventArgs(New RecognitionResult(CStr(phrase))))
+        Public Sub RecognizeAsyncCancel()
+            session = Nothing
+        End Sub
+
+        Private Sub Recognize(current As Object, phrase As String)
+            If current Is session Then
+                RaiseEvent SpeechRecognized(Me, New SpeechRecognizedEventArgs(New RecognitionResult(phrase)))
             End If
         End Sub
     End Class
