@@ -32,11 +32,11 @@ Public Class SRecognition
         ' Ends a session that is still running, as the input can't change while one runs.
         recognizer.RecognizeAsyncCancel()
         recognizer.SetInputToDefaultAudioDevice()
-        Dim numberGrammar As New Grammar(New GrammarBuilder(New Choices(Voice.Commands)))
+        Dim commandGrammar As New Grammar(New GrammarBuilder(New Choices(Voice.Commands)))
 
         ' Replaces the grammar from an earlier start instead of stacking another copy.
         recognizer.UnloadAllGrammars()
-        recognizer.LoadGrammar(numberGrammar)
+        recognizer.LoadGrammar(commandGrammar)
 
         ' Removing first keeps repeated starts from attaching the handler twice, which would
         ' append each phrase twice.
