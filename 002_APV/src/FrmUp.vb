@@ -14,7 +14,7 @@ Public Class FrmUp
         Tmr1.Start()
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tmr1.Tick
+    Private Sub Tmr1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tmr1.Tick
         End
     End Sub
 
