@@ -61,8 +61,7 @@ Public Class SRecognition
     End Sub
 
     Private Sub recognizer_SpeechRecognized(ByVal sender As Object, ByVal e As SpeechRecognizedEventArgs)
-        Dim s As String = e.Result.Text
         ' Appends with no separator and keeps the existing text.
-        cDisplay.Text = cDisplay.Text & s
+        cDisplay.Text = cDisplay.Text & e.Result.Text
     End Sub
 End Class
